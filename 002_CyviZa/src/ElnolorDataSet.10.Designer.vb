@@ -629,6 +629,345 @@ Partial Public Class ElnolorDataSet
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Height() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.HeightColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Height' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.HeightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IkLength() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.IkLengthColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IkLength' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.IkLengthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property FireClass() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.FireClassColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FireClass' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.FireClassColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IDockType() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.IDockTypeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IDockType' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.IDockTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MatNr() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.MatNrColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MatNr' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.MatNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Stongness() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.StongnessColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Stongness' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.StongnessColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RFAFile() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.RFAFileColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RFAFile' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.RFAFileColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ImageFile() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.ImageFileColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImageFile' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.ImageFileColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Err() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCALVANORElnolor.ErrColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Err' in table 'CALVANORElnolor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCALVANORElnolor.ErrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMatNrNull() As Boolean
+            Return Me.IsNull(Me.tableCALVANORElnolor.MatNrColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMatNrNull()
+            Me(Me.tableCALVANORElnolor.MatNrColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsImageFileNull() As Boolean
+            Return Me.IsNull(Me.tableCALVANORElnolor.ImageFileColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetImageFileNull()
+            Me(Me.tableCALVANORElnolor.ImageFileColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class SelectedIKRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableSelectedIK As SelectedIKDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSelectedIK = CType(Me.Table,SelectedIKDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableSelectedIK.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSelectedIK.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MatNumber() As String
+            Get
+                Return CType(Me(Me.tableSelectedIK.MatNumberColumn),String)
+            End Get
+            Set
+                Me(Me.tableSelectedIK.MatNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IKType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSelectedIK.IKTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IKType' in table 'SelectedIK' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSelectedIK.IKTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RFAFile() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSelectedIK.RFAFileColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RFAFile' in table 'SelectedIK' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSelectedIK.RFAFileColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ImageFile() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSelectedIK.ImageFileColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImageFile' in table 'SelectedIK' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSelectedIK.ImageFileColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class StongnessRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableStongness As StongnessDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableStongness = CType(Me.Table,StongnessDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Value() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableStongness.ValueColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Value' in table 'Stongness' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStongness.ValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DisplayValue() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableStongness.DisplayValueColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DisplayValue' in table 'Stongness' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStongness.DisplayValueColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ImplementationRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableImplementation = CType(Me.Table,ImplementationDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Value() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableImplementation.ValueColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Value' in table 'Implementation' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImplementation.ValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DisplayValue() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableImplementation.DisplayValueColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DisplayValue' in table 'Implementation' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImplementation.DisplayValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsValueNull() As Boolean
+            Return Me.IsNull(Me.tableImplementation.ValueColumn)
+        End Function
     End Class
     
 End Class

@@ -9,7 +9,7 @@ Partial Public Class ElnolorDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddSelectedIKRow(ByVal MatNumber As String, ByVal IKType As String, ByVal RFAFile As String, ByVal ImageFile As String) As SelectedIKRow
+        Public Overloads Function AddSelectedIKRow(ByVal MatNumber As String, ByVal IKType As String, ByVal RFAFile As String, ByVal ImageFile As String) As SelectedIKRow
             Dim rowSelectedIKRow As SelectedIKRow = CType(Me.NewRow,SelectedIKRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, MatNumber, IKType, RFAFile, ImageFile}
             rowSelectedIKRow.ItemArray = columnValuesArray
