@@ -99,4 +99,66 @@ Public Class SelectorTests
         Assert.False(id.btnSelect.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub ConcretePanelNarrowsTheListsColumnByColumn()
+        Dim bb As LOD450SelectorBB = Panel(New LOD450SelectorBB)
+        bb.SelectMainType("K")
+        Assert.Equal({"K"}, Entries(bb.lsbSubType))
+        Assert.Equal({"80 mm"}, Entries(bb.lsbThickness))
+        Assert.Equal({"CV35", "CV50"}, Entries(bb.lsbCV))
+        Assert.Empty(Entries(bb.lsbStrong))
+        Pick(bb.lsbCV, "CV35")
+        Assert.Equal({"180 mm"}, Entries(bb.lsbHeight))
+        Assert.Equal({"20", "30"}, Entries(bb.lsbStrong))
+        Assert.False(bb.btnSelect.Enabled)
+        Pick(bb.lsbStrong, "30")
+        bb.btnSelect.PerformClick()
+
+        Assert.Equal("1000102", selected.MatNumber)
+        Assert.Equal("K30-CV35-H180", selected.IKType)
+        Assert.Equal("ElnolorBB", selected.RFALibrary)
+        Assert.Equal({"CV35", "CV50"}, Entries(bb.lsbCV))
+    End Sub
+
+    <Fact>
+    Public Sub ConcreteSteelPanelSelectsTheLastRowLeft()
+        Dim bs As LOD450SelectorBS = Panel(New LOD450SelectorBS)
+        bs.SelectMainType("KS")
+        Assert.Equal({"14", "20"}, Entries(bs.lsbStrong))
+        Pick(bs.lsbStrong, "20")
+        Assert.Equal({"V10", "V8"}, Entries(bs.lsbShear))
+        Pick(bs.lsbShear, "V10")
+        Assert.Equal({"200 mm"}, Entries(bs.lsbHeight))
+        bs.btnSelect.PerformClick()
+
+        Assert.Equal("1100103", selected.MatNumber)
+        Assert.Equal("KS20-V10-H200", selected.IKType)
+        Assert.Equal("ElnolorBS", selected.RFALibrary)
+    End Sub
+
+    <Fact>
+    Public Sub ConcretePanelsShowAMaterialNumberOrATypeWithoutData()
+        Dim bb As LOD450SelectorBB = Panel(New LOD450SelectorBB)
+        bb.SelectMainType("Q")
+        bb.SelectElnolor("999")
+        Assert.Equal({"10", "20"}, Entries(bb.lsbStrong))
+        bb.SelectElnolor("1000401")
+        Assert.Equal({"D"}, Entries(bb.lsbSubType))
+        Assert.Equal({"30"}, Entries(bb.lsbStrong))
+        bb.btnSelect.PerformClick()
+        Assert.Equal("D30-CV35-H200", selected.IKType)
+        bb.SelectElnolor("1000104")
+        Assert.Equal("Type data not available yet...", bb.lblError.Text)
+        Assert.False(bb.btnSelect.Enabled)
+
+        Dim bs As LOD450SelectorBS = Panel(New LOD450SelectorBS)
+        bs.SelectElnolor("1100202")
+        Assert.Equal({"12"}, Entries(bs.lsbStrong))
+        bs.btnSelect.PerformClick()
+        Assert.Equal("QS12-H180", selected.IKType)
+        bs.SelectElnolor("1100104")
+        Assert.Equal("Type data not available yet...", bs.lblError.Text)
+        Assert.False(bs.btnSelect.Enabled)
+    End Sub
+
 End Class
