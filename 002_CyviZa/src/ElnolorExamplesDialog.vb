@@ -9,13 +9,13 @@ Public Class ElnolorExamplesDialog
             ' Values without a case keep the previous picture and title, which before any set are
             ' the designer's BB_450 image and caption.
             Select Case value
-                Case Globals.JointTypeEnum.Beton2Beton_OB_MB
-                    pictExample.Image = My.Resources.ElnolorSamples.BB_450
+                Case Globals.JointTypeEnum.Beton2Beton
+                    pictExample.Image = My.Resources.Resources.BB_450
                     Me.Text = "B2B"
-                Case Globals.JointTypeEnum.Beton2Beton_MB_MB_V2
-                    pictExample.Image = My.Resources.ElnolorSamples.BB_300
+                Case Globals.JointTypeEnum.Beton2Steel
+                    pictExample.Image = My.Resources.Resources.BB_300
                     Me.Text = "B2S"
-                Case Globals.JointTypeEnum.Staal2Staal
+                Case Globals.JointTypeEnum.Steel2Steel
                     pictExample.Image = My.Resources.Resources.ixlavio_logo
                     Me.Text = "S2S"
             End Select

@@ -177,6 +177,10 @@ Public Class LOD450Dialog
         prvInitializeSelectiorControl(msMainType)
     End Sub
 
+    Private Sub uexp_SelectedGroupChanged(sender As Object, e As Infragistics.Win.UltraWinExplorerBar.GroupEventArgs) Handles uexp.SelectedGroupChanged
+        btnKeuze.Enabled = uexp.SelectedGroup IsNot Nothing
+    End Sub
+
     Private Sub uexp_MouseEnterElement(sender As Object, e As Infragistics.Win.UIElementEventArgs) Handles uexp.MouseEnterElement
         If TypeOf e.Element Is Infragistics.Win.UltraWinExplorerBar.ItemImageAreaUIElement Then
             Dim item As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem

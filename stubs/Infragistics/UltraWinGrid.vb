@@ -204,6 +204,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Implements ISupportInitialize
         Private mDataSource As Object
         Private mDataMember As String = ""
+        Private binding As Boolean
         Private ReadOnly grid As New GridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
                                                     .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .RowHeadersVisible = False}
         Public ReadOnly Property DisplayLayout As New UltraGridLayout
@@ -217,7 +218,9 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Public Sub New()
             Controls.Add(grid)
-            AddHandler grid.SelectionChanged, Sub() RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
+            AddHandler grid.SelectionChanged, Sub()
+                                                 If Not binding Then RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
+                                             End Sub
             AddHandler grid.CellContentClick, Sub(sender As Object, e As DataGridViewCellEventArgs)
                                                   If e.RowIndex >= 0 AndAlso TypeOf grid.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then
                                                       RaiseEvent ClickCellButton(Me, New CellEventArgs(New UltraGridCell(New UltraGridRow(Me, grid.Rows(e.RowIndex)), Column(grid.Columns(e.ColumnIndex).Name))))
@@ -268,6 +271,16 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Binds the data source anew and shows the band's columns: hidden ones hidden,
         ''' captions as headers, button columns as buttons.</summary>
         Public Sub DataBind()
+            binding = True
+            Try
+                Bind()
+            Finally
+                binding = False
+            End Try
+        End Sub
+
+        ''' <summary>Binding selects no row.</summary>
+        Private Sub Bind()
             grid.AutoGenerateColumns = False
             grid.DataSource = Nothing
             grid.Columns.Clear()

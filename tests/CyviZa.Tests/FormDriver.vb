@@ -1,19 +1,58 @@
 ''' <summary>Drives modal forms from a timer on the test's own thread, as a user would.</summary>
 Friend Module FormDriver
-    ''' <summary>Runs each step in turn on the first shown form of its type, then stops.</summary>
-    Public Function WhenShown(Of T As Form)(ParamArray steps As Action(Of T)()) As Timer
-        Dim tmr As New Timer With {.Interval = 150}
+    ''' <summary>Runs each step in turn on the first shown form of its type, then stops. A step
+    ''' that fails closes the form, and disposing the driver throws its exception.</summary>
+    Public Function WhenShown(Of T As Form)(ParamArray steps As Action(Of T)()) As FormSteps
+        Dim driver As New FormSteps
         Dim nextStep As Integer = 0
+        AddHandler driver.Timer.Tick, Sub()
+                                          Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                          If frm Is Nothing OrElse Not frm.Visible Then Return
+                                          driver.Timer.Stop()
+                                          nextStep += 1
+                                          Try
+                                              steps(nextStep - 1)(frm)
+                                              If nextStep < steps.Length Then driver.Timer.Start()
+                                          Catch ex As Exception
+                                              driver.Failure = ex
+                                              frm.Close()
+                                          End Try
+                                      End Sub
+        driver.Timer.Start()
+        Return driver
+    End Function
+
+    ''' <summary>Answers the message box that the action shows, and gives back its text.</summary>
+    Public Function MessageOf(action As Action) As String
+        Dim text As String = Nothing
+        Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
-                                 Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                 If frm Is Nothing OrElse Not frm.Visible Then Return
-                                 If nextStep = steps.Length - 1 Then tmr.Stop()
-                                 nextStep += 1
-                                 steps(nextStep - 1)(frm)
+                                 Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.GetType().Name.Contains("MessageBox"))
+                                 If box Is Nothing Then Return
+                                 tmr.Stop()
+                                 Dim fields = box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                 text = String.Join(" ", fields.Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(box)))
+                                 box.Close()
                              End Sub
         tmr.Start()
-        Return tmr
+        action()
+        tmr.Dispose()
+        Return text
     End Function
+
+    ''' <summary>Runs the action and waits until the picture box has loaded the image it set.</summary>
+    Public Sub WaitForImage(picture As PictureBox, action As Action)
+        Dim loaded As Boolean
+        Dim done As ComponentModel.AsyncCompletedEventHandler = Sub() loaded = True
+        AddHandler picture.LoadCompleted, done
+        action()
+        Dim until As Date = Date.Now.AddSeconds(10)
+        Do Until loaded OrElse Date.Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        RemoveHandler picture.LoadCompleted, done
+    End Sub
 
     ''' <summary>Clicks a control as the pointer does, for controls without PerformClick.</summary>
     Public Sub ClickOn(ctl As Control)
@@ -41,3 +80,14 @@ Friend Module FormDriver
         Return selector
     End Function
 End Module
+
+Friend Class FormSteps
+    Implements IDisposable
+    Public ReadOnly Timer As New Timer With {.Interval = 150}
+    Public Failure As Exception
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Timer.Dispose()
+        If Failure IsNot Nothing Then Throw New Exception("A step failed", Failure)
+    End Sub
+End Class
