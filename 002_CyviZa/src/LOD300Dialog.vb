@@ -24,7 +24,7 @@ Public Class LOD300Dialog
         End Get
     End Property
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
         lstSelectedElnolors.Clear()
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()

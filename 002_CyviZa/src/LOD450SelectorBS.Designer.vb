@@ -119,7 +119,6 @@ Partial Class LOD450SelectorBS
         '
         'btnSelect
         '
-        Me.btnSelect.Anchor = System.Windows.Forms.AnchorStyles.Top
         Me.btnSelect.BackColor = System.Drawing.SystemColors.ButtonFace
         Me.btnSelect.Enabled = False
         Me.btnSelect.Location = New System.Drawing.Point(228, 1)

@@ -40,20 +40,6 @@ Friend Module FormDriver
         Return text
     End Function
 
-    ''' <summary>Runs the action and waits until the picture box has loaded the image it set.</summary>
-    Public Sub WaitForImage(picture As PictureBox, action As Action)
-        Dim loaded As Boolean
-        Dim done As ComponentModel.AsyncCompletedEventHandler = Sub() loaded = True
-        AddHandler picture.LoadCompleted, done
-        action()
-        Dim until As Date = Date.Now.AddSeconds(10)
-        Do Until loaded OrElse Date.Now > until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-        RemoveHandler picture.LoadCompleted, done
-    End Sub
-
     ''' <summary>Clicks a control as the pointer does, for controls without PerformClick.</summary>
     Public Sub ClickOn(ctl As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})

@@ -23,7 +23,12 @@ Public Class LOD450Tests
     Private Function Execute(ParamArray steps As Action(Of LOD450Dialog)()) As Result
         Dim data As New ExternalCommandData(New UIApplication(New Application, New UIDocument(project)))
         Dim result As Result
-        Using FormDriver.WhenShown(steps)
+        ' The preview loads at once, as Mono's picture box can't start a second load before the first ends.
+        Dim loadAtOnce As Action(Of LOD450Dialog)() = steps.Select(Function(s) New Action(Of LOD450Dialog)(Sub(dlg)
+                                                                                                                 dlg.pictIsokorb.WaitOnLoad = True
+                                                                                                                 s(dlg)
+                                                                                                             End Sub)).ToArray()
+        Using FormDriver.WhenShown(loadAtOnce)
             result = New LOD450().Execute(data, "", New ElementSet)
         End Using
         Dim progress As ImportDialog = Windows.Forms.Application.OpenForms.OfType(Of ImportDialog)().SingleOrDefault()
@@ -50,20 +55,20 @@ Public Class LOD450Tests
                                            dlg.dsElnolor.CALVANORElnolorSS.First(Function(r) r.MatNr = "1200201").RFAFile = "Missing"
                                            Choose(dlg, "groupSS", "typeQST")
                                            Pick(dlg.moSelectorSS.lsbStrong, "10")
-                                           WaitForImage(dlg.pictIsokorb, Sub() dlg.moSelectorSS.btnSelect.PerformClick())
+                                           dlg.moSelectorSS.btnSelect.PerformClick()
                                        End Sub,
                                        Sub(dlg)
                                            Choose(dlg, "groupSS", "typeKST")
                                            shownPanel = dlg.Controls.OfType(Of LOD450Selector)().Single(Function(p) p.Visible)
                                            Pick(dlg.moSelectorSS.lsbStrong, "16")
                                            dlg.moSelectorSS.txtHeight.Text = "160"
-                                           WaitForImage(dlg.pictIsokorb, Sub() dlg.moSelectorSS.btnSelect.PerformClick())
+                                           dlg.moSelectorSS.btnSelect.PerformClick()
                                        End Sub,
                                        Sub(dlg)
                                            Choose(dlg, "groupBB", "typeK")
                                            Pick(dlg.moSelectorBB.lsbCV, "CV35")
                                            Pick(dlg.moSelectorBB.lsbStrong, "30")
-                                           WaitForImage(dlg.pictIsokorb, Sub() dlg.moSelectorBB.btnSelect.PerformClick())
+                                           dlg.moSelectorBB.btnSelect.PerformClick()
                                        End Sub,
                                        Sub(dlg) dlg.btnImport.PerformClick())
 
@@ -87,7 +92,7 @@ Public Class LOD450Tests
                     dlg.btnMatNr.PerformClick()
                     found = dlg.uexp.Groups("groupBS").Selected AndAlso dlg.uexp.Groups("groupBS").Items("typeKS").Active
                     panelName = dlg.Controls.OfType(Of LOD450Selector)().Single(Function(p) p.Visible).Name
-                    WaitForImage(dlg.pictIsokorb, Sub() dlg.moSelectorBS.btnSelect.PerformClick())
+                    dlg.moSelectorBS.btnSelect.PerformClick()
                     dlg.txtMatNumber.Text = "4711"
                     message = MessageOf(Sub() dlg.btnMatNr.PerformClick())
                 End Sub,
@@ -105,7 +110,7 @@ Public Class LOD450Tests
         Dim result As Result = Execute(Sub(dlg)
                                            Choose(dlg, "groupID", "typeID1")
                                            dlg.moSelectorID.SelectElnolor("1300103")
-                                           WaitForImage(dlg.pictIsokorb, Sub() dlg.moSelectorID.btnSelect.PerformClick())
+                                           dlg.moSelectorID.btnSelect.PerformClick()
                                            previewShown = dlg.pictIsokorb.Visible
                                            preview = dlg.lblIsokorbType.Text
                                            dlg.moSelectorID.SelectElnolor("1300103")
