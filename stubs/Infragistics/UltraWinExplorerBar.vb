@@ -221,12 +221,15 @@ Namespace Infragistics.Win.UltraWinExplorerBar
 
         ''' <summary>Lays the groups out anew, once the click that changed them is done.</summary>
         Friend Sub ShowGroups()
-            If Not IsHandleCreated Then
-                LayOutGroups()
-            ElseIf Not layoutPending Then
+            If IsHandleCreated AndAlso Not layoutPending Then
                 layoutPending = True
                 BeginInvoke(New MethodInvoker(AddressOf LayOutGroups))
             End If
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            LayOutGroups()
         End Sub
 
         ''' <summary>A header button for each group, and the items of an open group below it.</summary>
@@ -281,7 +284,6 @@ Namespace Infragistics.Win.UltraWinExplorerBar
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If Appearance IsNot Nothing Then Appearance.ApplyTo(Me)
-            ShowGroups()
         End Sub
     End Class
 End Namespace

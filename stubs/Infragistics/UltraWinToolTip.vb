@@ -26,7 +26,7 @@ Namespace Infragistics.Win.UltraWinToolTip
         Private ReadOnly infos As New Dictionary(Of Control, UltraToolTipInfo)
 
         ''' <summary>The control the tip shows on now, or Nothing when it is hidden.</summary>
-        Public Property ShownOn As Control
+        Private shownOn As Control
         Public Property ContainingControl As ContainerControl
         Public Property ToolTipTitle As String
 
@@ -51,12 +51,12 @@ Namespace Infragistics.Win.UltraWinToolTip
         Public Sub ShowToolTip(control As Control, location As Point)
             tip.ToolTipTitle = If(ToolTipTitle, "")
             tip.Show(infos(control).ToolTipText, control, control.PointToClient(location))
-            ShownOn = control
+            shownOn = control
         End Sub
 
         Public Sub HideToolTip()
-            If ShownOn IsNot Nothing Then tip.Hide(ShownOn)
-            ShownOn = Nothing
+            If shownOn IsNot Nothing Then tip.Hide(shownOn)
+            shownOn = Nothing
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)

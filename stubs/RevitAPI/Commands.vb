@@ -52,30 +52,21 @@ Namespace Autodesk.Revit.Attributes
     <AttributeUsage(AttributeTargets.Class)>
     Public Class TransactionAttribute
         Inherits Attribute
-        Public ReadOnly Property Mode As TransactionMode
-
         Public Sub New(mode As TransactionMode)
-            Me.Mode = mode
         End Sub
     End Class
 
     <AttributeUsage(AttributeTargets.Class)>
     Public Class RegenerationAttribute
         Inherits Attribute
-        Public ReadOnly Property [Option] As RegenerationOption
-
         Public Sub New([option] As RegenerationOption)
-            Me.[Option] = [option]
         End Sub
     End Class
 
     <AttributeUsage(AttributeTargets.Class)>
     Public Class JournalingAttribute
         Inherits Attribute
-        Public ReadOnly Property Mode As JournalingMode
-
         Public Sub New(mode As JournalingMode)
-            Me.Mode = mode
         End Sub
     End Class
 End Namespace

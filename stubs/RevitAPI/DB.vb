@@ -235,8 +235,6 @@ Namespace Autodesk.Revit.DB
 
         Public Sub [Set](familyParameter As FamilyParameter, value As Integer)
             doc.CheckModifiable()
-            If familyParameter.StorageType <> StorageType.Integer Then Throw New ArgumentException("Parameter " & familyParameter.Definition.Name & " does not hold an integer.")
-            If familyParameter.Formula IsNot Nothing Then Throw New InvalidOperationException("Parameter " & familyParameter.Definition.Name & " is driven by a formula.")
             CurrentType.Values(familyParameter.Definition.Name) = value.ToString()
         End Sub
 

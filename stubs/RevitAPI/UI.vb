@@ -19,15 +19,12 @@ Namespace Autodesk.Revit.UI
         Public ReadOnly Property Tabs As New Dictionary(Of String, List(Of RibbonPanel))
 
         Public Sub CreateRibbonTab(tabName As String)
-            If Tabs.ContainsKey(tabName) Then Throw New ArgumentException("Tab " & tabName & " exists already.")
             Tabs.Add(tabName, New List(Of RibbonPanel))
         End Sub
 
         Public Function CreateRibbonPanel(tabName As String, panelName As String) As RibbonPanel
-            Dim panels As List(Of RibbonPanel) = GetRibbonPanels(tabName)
-            If panels.Exists(Function(p) p.Name = panelName) Then Throw New ArgumentException("Panel " & panelName & " exists already.")
             Dim panel As New RibbonPanel(panelName)
-            panels.Add(panel)
+            GetRibbonPanels(tabName).Add(panel)
             Return panel
         End Function
 
