@@ -183,11 +183,6 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class BeforeRowsDeletedEventArgs
         Inherits CancelEventArgs
         Public Property DisplayPromptMsg As Boolean = True
-        Public ReadOnly Property Rows As UltraGridRow()
-
-        Public Sub New(rows As UltraGridRow())
-            Me.Rows = rows
-        End Sub
     End Class
 
     ''' <summary>The grid of cells, whose cell buttons a caller can press.</summary>
@@ -268,8 +263,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Return If(found, New UltraGridColumn(key))
         End Function
 
-        ''' <summary>Binds the data source anew and shows the band's columns: hidden ones hidden,
-        ''' captions as headers, button columns as buttons.</summary>
+        ''' <summary>Binds the data source anew and shows the band's columns in their order: hidden ones
+        ''' hidden, captions as headers, button columns as buttons.</summary>
         Public Sub DataBind()
             binding = True
             Try
@@ -287,26 +282,25 @@ Namespace Infragistics.Win.UltraWinGrid
             If mDataSource Is Nothing Then Return
             Dim list As Object = If(TypeOf mDataSource Is BindingSource, mDataSource, ListBindingHelper.GetList(mDataSource, mDataMember))
             Dim properties As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(list)
-            Dim b As UltraGridBand = Band()
+            Dim columns As New List(Of Tuple(Of UltraGridColumn, DataGridViewColumn))
             For Each p As PropertyDescriptor In properties
                 If GetType(IBindingList).IsAssignableFrom(p.PropertyType) Then Continue For
                 Dim c As UltraGridColumn = Column(p.Name)
-                grid.Columns.Add(New DataGridViewTextBoxColumn With {.Name = p.Name, .DataPropertyName = p.Name, .HeaderText = If(c.Header.Caption, p.Name), .Visible = Not c.Hidden})
+                columns.Add(Tuple.Create(Of UltraGridColumn, DataGridViewColumn)(c, New DataGridViewTextBoxColumn With {.Name = p.Name, .DataPropertyName = p.Name, .HeaderText = If(c.Header.Caption, p.Name), .Visible = Not c.Hidden}))
             Next
+            Dim b As UltraGridBand = Band()
             If b IsNot Nothing Then
-                For Each c As UltraGridColumn In b.Columns.Where(Function(x) x.Style = ColumnStyle.Button AndAlso Not grid.Columns.Contains(x.Key))
-                    grid.Columns.Add(New DataGridViewButtonColumn With {.Name = c.Key, .HeaderText = If(c.Header.Caption, ""), .Text = "X", .UseColumnTextForButtonValue = True, .Width = Math.Max(c.Width, 24)})
-                Next
-                For Each c As UltraGridColumn In b.Columns.Where(Function(x) grid.Columns.Contains(x.Key)).OrderBy(Function(x) x.Header.VisiblePosition)
-                    grid.Columns(c.Key).DisplayIndex = Math.Min(c.Header.VisiblePosition, grid.Columns.Count - 1)
+                For Each c As UltraGridColumn In b.Columns.Where(Function(x) x.Style = ColumnStyle.Button AndAlso properties.Find(x.Key, False) Is Nothing)
+                    columns.Add(Tuple.Create(Of UltraGridColumn, DataGridViewColumn)(c, New DataGridViewButtonColumn With {.Name = c.Key, .HeaderText = If(c.Header.Caption, ""), .Text = "X", .UseColumnTextForButtonValue = True, .Width = Math.Max(c.Width, 24)}))
                 Next
             End If
+            grid.Columns.AddRange(columns.OrderBy(Function(x) x.Item1.Header.VisiblePosition).Select(Function(x) x.Item2).ToArray())
             grid.DataSource = list
             grid.ClearSelection()
         End Sub
 
         Friend Function DeleteRow(row As UltraGridRow) As Boolean
-            Dim e As New BeforeRowsDeletedEventArgs({row})
+            Dim e As New BeforeRowsDeletedEventArgs
             RaiseEvent BeforeRowsDeleted(Me, e)
             If e.Cancel Then Return False
             If e.DisplayPromptMsg AndAlso MessageBox.Show("Delete the selected row?", "Delete", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Return False
@@ -318,6 +312,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
+        ''' <summary>Binds again once the designer has added the bands.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             DataBind()
         End Sub

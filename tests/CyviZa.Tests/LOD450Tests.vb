@@ -107,6 +107,7 @@ Public Class LOD450Tests
     <Fact>
     Public Sub SelectionGridShowsRemovesAndRefusesTwins()
         Dim preview As String = "", previewShown As Boolean, importHidden As Boolean, message As String = ""
+        Dim headers As String() = Nothing
         Dim result As Result = Execute(Sub(dlg)
                                            Choose(dlg, "groupID", "typeID1")
                                            dlg.moSelectorID.SelectElnolor("1300103")
@@ -116,12 +117,14 @@ Public Class LOD450Tests
                                            dlg.moSelectorID.SelectElnolor("1300103")
                                            message = MessageOf(Sub() dlg.moSelectorID.btnSelect.PerformClick())
                                            Dim grid As Infragistics.Win.UltraWinGrid.GridView = dlg.ugSelection.Controls.OfType(Of Infragistics.Win.UltraWinGrid.GridView)().Single()
+                                           headers = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToArray()
                                            grid.PerformCellButtonClick(0, "Remove")
                                            importHidden = Not dlg.btnImport.Visible
                                        End Sub,
                                        Sub(dlg) dlg.btnCancel.PerformClick())
 
         Assert.True(previewShown)
+        Assert.Equal({"Type", "Materiaalnummer", ""}, headers)
         Assert.Equal("IDock1-L800-H200 " & vbNewLine & " Mat.Nr. 1300103", preview)
         Assert.Contains("is allready selected", message)
         Assert.True(importHidden)
