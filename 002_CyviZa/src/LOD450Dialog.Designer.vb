@@ -341,6 +341,7 @@ Partial Class LOD450Dialog
         Me.pictIsokorb.TabIndex = 25
         Me.pictIsokorb.TabStop = False
         Me.pictIsokorb.Visible = False
+        Me.pictIsokorb.WaitOnLoad = True
         '
         'UltraLabel1
         '

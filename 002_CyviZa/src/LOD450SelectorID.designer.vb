@@ -77,7 +77,7 @@ Partial Class LOD450SelectorID
         '
         'btnSelect
         '
-        Me.btnSelect.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.btnSelect.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSelect.BackColor = System.Drawing.SystemColors.ButtonFace
         Me.btnSelect.Enabled = False
         Me.btnSelect.Location = New System.Drawing.Point(180, 1)

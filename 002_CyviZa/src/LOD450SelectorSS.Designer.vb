@@ -69,7 +69,7 @@ Partial Class LOD450SelectorSS
         '
         'btnSelect
         '
-        Me.btnSelect.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.btnSelect.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.btnSelect.BackColor = System.Drawing.SystemColors.ButtonFace
         Me.btnSelect.Enabled = False
         Me.btnSelect.Location = New System.Drawing.Point(155, 1)

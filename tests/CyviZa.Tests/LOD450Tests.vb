@@ -23,12 +23,7 @@ Public Class LOD450Tests
     Private Function Execute(ParamArray steps As Action(Of LOD450Dialog)()) As Result
         Dim data As New ExternalCommandData(New UIApplication(New Application, New UIDocument(project)))
         Dim result As Result
-        ' The preview loads at once, as Mono's picture box can't start a second load before the first ends.
-        Dim loadAtOnce As Action(Of LOD450Dialog)() = steps.Select(Function(s) New Action(Of LOD450Dialog)(Sub(dlg)
-                                                                                                                 dlg.pictIsokorb.WaitOnLoad = True
-                                                                                                                 s(dlg)
-                                                                                                             End Sub)).ToArray()
-        Using FormDriver.WhenShown(loadAtOnce)
+        Using FormDriver.WhenShown(steps)
             result = New LOD450().Execute(data, "", New ElementSet)
         End Using
         Dim progress As ImportDialog = Windows.Forms.Application.OpenForms.OfType(Of ImportDialog)().SingleOrDefault()
@@ -82,6 +77,23 @@ Public Class LOD450Tests
         Assert.Equal("160", kst.Contents.ValueOf(kst.Contents.Parameter("Elnolor® type KST_height")))
         Dim k As Family = Families()("Elnolor K30-CV35-H180")
         Assert.Equal("K type 30 kNm", k.Contents.ValueOf(k.Contents.Parameter("Elnolor description")))
+    End Sub
+
+    <Fact>
+    Public Sub SelectButtonIsClearOfTheOtherControlsOnTheSSAndIDockPanels()
+        Dim covered As New List(Of String)
+        Dim inspect = Sub(panel As LOD450Selector)
+                          Dim button As Control = panel.Controls("btnSelect")
+                          covered.AddRange(panel.Controls.Cast(Of Control)().Where(Function(c) c IsNot button AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(button.Bounds)).Select(Function(c) panel.Name & "." & c.Name))
+                      End Sub
+        Execute(Sub(dlg)
+                    Choose(dlg, "groupSS", "typeKST")
+                    inspect(dlg.moSelectorSS)
+                    Choose(dlg, "groupID", "typeID1")
+                    inspect(dlg.moSelectorID)
+                    dlg.btnCancel.PerformClick()
+                End Sub)
+        Assert.Empty(covered)
     End Sub
 
     <Fact>
