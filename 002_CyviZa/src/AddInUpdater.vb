@@ -118,11 +118,12 @@ Public Class AddInUpdater
         Try
             ' Open file.
             Dim sFileName As String = prvGetResourceFilePath(SETTINGS_FILE)
-            Dim srSettings As IO.StreamReader = New IO.StreamReader(sFileName, System.Text.Encoding.Default)
-            ' Read and trim input.
-            Dim ver As String = srSettings.ReadLine.Trim()
-            Dim setup As String = srSettings.ReadLine.Trim()
-            srSettings.Close()
+            Dim ver, setup As String
+            Using srSettings As IO.StreamReader = New IO.StreamReader(sFileName, System.Text.Encoding.Default)
+                ' Read and trim input.
+                ver = srSettings.ReadLine.Trim()
+                setup = srSettings.ReadLine.Trim()
+            End Using
             ' Save values.
             VersionFileURI = New Uri(ver)
             SetupFileURI = New Uri(setup)
@@ -143,8 +144,10 @@ Public Class AddInUpdater
             client.Proxy = System.Net.WebRequest.DefaultWebProxy
             client.Proxy.Credentials = client.Credentials
             Dim stream As IO.Stream = client.OpenRead(VersionFileURI)
-            Dim rdr As New IO.StreamReader(stream)
-            Dim sData As String = rdr.ReadToEnd()
+            Dim sData As String
+            Using rdr As New IO.StreamReader(stream)
+                sData = rdr.ReadToEnd()
+            End Using
             verLatest = New Version(sData)
         Catch exF As FormatException
             Throw New FormatException("Version file has wrong format.")
@@ -152,6 +155,8 @@ Public Class AddInUpdater
             Throw New FormatException("Cannot access the update server: " + exW.Message)
         Catch ex As Exception
             Throw
+        Finally
+            client.Dispose()
         End Try
         Return verLatest
     End Function ' GetLatestVersion

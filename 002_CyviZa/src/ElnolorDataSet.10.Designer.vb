@@ -301,10 +301,10 @@ Partial Public Class ElnolorDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Value() As Integer
+        Public Property Value() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableHeight.ValueColumn),Integer)
+                    Return CType(Me(Me.tableHeight.ValueColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Value' in table 'Height' is DBNull.", e)
                 End Try

@@ -104,7 +104,7 @@ Partial Public Class ElnolorDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddHeightRow(ByVal Value As Integer, ByVal DisplayValue As String) As HeightRow
+        Public Overloads Function AddHeightRow(ByVal Value As Double, ByVal DisplayValue As String) As HeightRow
             Dim rowHeightRow As HeightRow = CType(Me.NewRow,HeightRow)
             Dim columnValuesArray() As Object = New Object() {Value, DisplayValue}
             rowHeightRow.ItemArray = columnValuesArray
@@ -136,7 +136,7 @@ Partial Public Class ElnolorDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnValue = New Global.System.Data.DataColumn("Value", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValue = New Global.System.Data.DataColumn("Value", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValue)
             Me.columnDisplayValue = New Global.System.Data.DataColumn("DisplayValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDisplayValue)

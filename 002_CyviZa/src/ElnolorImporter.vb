@@ -98,8 +98,8 @@ Public Class ElnolorImporter
             For Each dim1 As Tuple(Of String, Double) In Params
                 Dim dimName As String = dim1.Item1
                 ' Dialog dimensions replace catalog values of the same name. The Double becomes a
-                ' string in the current culture, e.g. 160.0 becomes "160".
-                Dim dimValue As String = dim1.Item2
+                ' string with a decimal point in any culture, e.g. 160.5 becomes "160.5".
+                Dim dimValue As String = dim1.Item2.ToString(Globalization.CultureInfo.InvariantCulture)
 
                 If dictParamValues.ContainsKey(dimName) Then 'dictionary param values are from xml file
                     dictParamValues(dimName) = dimValue      ' and params are from the import method
@@ -114,35 +114,42 @@ Public Class ElnolorImporter
 
             Dim trFamilyDoc As New Transaction(familyDoc, "Edit family")
             trFamilyDoc.Start()
+            Try
+                Dim familyMgr As FamilyManager = familyDoc.FamilyManager
+                Dim famType As FamilyType = Nothing
+                ' If several types share the name, the last match wins. NewType adds the type when the
+                ' library lacks it. Either way the type is made current, so Set writes to it.
+                For Each ft As FamilyType In familyMgr.Types
+                    If (ft.Name = Me.msElnolorType) Then
+                        famType = ft
+                    End If
+                Next
 
-            Dim familyMgr As FamilyManager = familyDoc.FamilyManager
-            Dim famType As FamilyType = Nothing
-            ' If several types share the name, the last match wins. NewType adds the type when the
-            ' library lacks it.
-            For Each ft As FamilyType In familyMgr.Types
-                If (ft.Name = Me.msElnolorType) Then
-                    famType = ft
+                If famType Is Nothing Then
+                    famType = familyMgr.NewType(Me.msElnolorType)
                 End If
-            Next
+                familyMgr.CurrentType = famType
 
-            If famType Is Nothing Then
-                famType = familyMgr.NewType(Me.msElnolorType)
-            End If
+                ' This must run inside trFamilyDoc, because SetFormula and Set modify the family
+                ' document.
+                Me.prvSetFamilyParameters(familyMgr, LOGstr)
 
-            ' This must run inside trFamilyDoc, because SetFormula and Set modify the family
-            ' document.
-            Me.prvSetFamilyParameters(familyMgr, LOGstr)
+                trFamilyDoc.Commit()
 
-            trFamilyDoc.Commit()
-
-            familyDoc.SaveAs(tmpElnolorPath)
+                familyDoc.SaveAs(tmpElnolorPath)
+            Catch
+                ' A failed edit or save leaves neither an open transaction nor an open document.
+                If trFamilyDoc.GetStatus() = TransactionStatus.Started Then trFamilyDoc.RollBack()
+                familyDoc.Close(False)
+                Throw
+            End Try
             familyDoc.Close()
 
             Dim loadedFamily As Family = Nothing
             Dim tr As New Transaction(Me.moDoc, "Import Elnolor")
             tr.Start()
             Try
-                ' A load or rename failure is shown and rolled back, not rethrown, so the
+                ' A load or rename failure is shown, logged and rolled back, not rethrown, so the
                 ' command's loop continues.
                 Me.moDoc.LoadFamily(tmpElnolorPath, loadedFamily)
                 ' This name is what the duplicate check above looks for on later imports.
@@ -151,6 +158,8 @@ Public Class ElnolorImporter
             Catch ex As Exception
                 TaskDialog.Show("Revit", ex.Message)
                 tr.RollBack()
+                LOGstr = LOGstr & String.Format("Error - {0}", ex.Message)
+                loadedFamily = Nothing
             End Try
 
             ' Cleanup also removes every other file in roaming AppData whose name starts with
@@ -172,7 +181,7 @@ Public Class ElnolorImporter
 
             End If
 
-            LOGstr = LOGstr & "Imported."
+            If loadedFamily IsNot Nothing Then LOGstr = LOGstr & "Imported."
 
         Catch ex As Exception
             Throw
@@ -312,7 +321,8 @@ Public Class ElnolorImporter
                         End If
 
                     Case StorageType.String
-                        FamMngr.SetFormula(fp, val)
+                        ' A text formula is the text in double quotes.
+                        FamMngr.SetFormula(fp, """" & val & """")
 
                     Case StorageType.Integer
                         ' For Yes/No parameters, any value outside LTrue, including "no", sets 0.

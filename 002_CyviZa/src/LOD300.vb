@@ -51,6 +51,7 @@ Public Class LOD300
                 End Try
             Next
         End If
+        dialog.Dispose()
 
         If bResult Then
             Return Result.Succeeded

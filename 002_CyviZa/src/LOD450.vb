@@ -33,7 +33,7 @@ Public Class LOD450
 
             Dim lstElnolors As List(Of ElnolorRFAPair) = dlg.SelectedElnolors
             If lstElnolors.Count = 0 Then
-                Return CType(CInt(bSuccess), Result)
+                Return Result.Succeeded
             End If
 
             Dim frmImport As New ImportDialog
@@ -78,6 +78,7 @@ Public Class LOD450
             ' Closing is only enabled once the loop has ended.
             frmImport.btnClose.Enabled = True
         End If
+        dlg.Dispose()
         If bSuccess = True Then
             Return Result.Succeeded
         Else

@@ -98,7 +98,7 @@ Public Class LOD450SelectorID
         lsbLenght.DataSource = dsElnolor.Length
 
         Dim moMaxHeight As ElnolorDataSet.HeightRow = dsElnolor.Height.NewHeightRow
-        moMaxHeight.Value = CInt(Selected.Height)
+        moMaxHeight.Value = Selected.Height
         moMaxHeight.DisplayValue = String.Format("{0} mm", Selected.Height)
         dsElnolor.Height.AddHeightRow(moMaxHeight)
         lsbHeight.DisplayMember = "DisplayValue"
@@ -117,7 +117,7 @@ Public Class LOD450SelectorID
         End If
         If lsbHeight.SelectedValue IsNot Nothing Then
             Dim dSelectedHeight As Double = CDbl(lsbHeight.SelectedValue)
-            sFilter += String.Format(" And Height ={0}", dSelectedHeight)
+            sFilter += String.Format(Globalization.CultureInfo.InvariantCulture, " And Height ={0}", dSelectedHeight)
         End If
 
         bsSIASIDock.Filter = sFilter
@@ -183,9 +183,8 @@ Public Class LOD450SelectorID
 
         For Each nHeight As Double In moHeight
             Dim moNewHeight As ElnolorDataSet.HeightRow = dsElnolor.Height.NewHeightRow
-            ' Value holds the height converted by CInt, while DisplayValue keeps the height as
-            ' stored, with " mm" appended.
-            moNewHeight.Value = CInt(nHeight)
+            ' Value holds the height as stored, and DisplayValue the same with " mm" appended.
+            moNewHeight.Value = nHeight
             moNewHeight.DisplayValue = String.Format("{0} mm", nHeight)
             dsElnolor.Height.AddHeightRow(moNewHeight)
         Next

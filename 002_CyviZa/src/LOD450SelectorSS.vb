@@ -147,18 +147,18 @@ Public Class LOD450SelectorSS
 
         Dim lRows = From r As ElnolorDataSet.CALVANORElnolorSSRow In dsElnolor.CALVANORElnolorSS _
             Where r.MainType = Me.msMainType _
-            Select r.Stongness, r.MatNr Distinct Order By Stongness
+            Select r.Stongness Distinct Order By Stongness
 
         If lRows.Count = 0 Then Exit Sub
 
 
-        ' The query is distinct per strength and MatNr pair, so a strength shared by several MatNr
-        ' is listed once for each of them.
+        ' The query is distinct per strength, so a strength shared by several MatNr is listed
+        ' once.
         For Each l In lRows
 
             newrow = dsElnolor.Stongness.NewStongnessRow
-            newrow.Value = l.Stongness
-            newrow.DisplayValue = l.Stongness
+            newrow.Value = l
+            newrow.DisplayValue = l
 
             dsElnolor.Stongness.AddStongnessRow(newrow)
         Next

@@ -8,8 +8,13 @@ Imports System.Xml.Linq
 
 Namespace Autodesk.Revit.ApplicationServices
     Public Class Application
+        ''' <summary>The documents opened and not closed yet.</summary>
+        Public ReadOnly Property Documents As New List(Of DB.Document)
+
         Public Function OpenDocumentFile(fileName As String) As DB.Document
-            Return New DB.Document(XDocument.Load(fileName).Root)
+            Dim doc As New DB.Document(XDocument.Load(fileName).Root) With {.OpenedBy = Me}
+            Documents.Add(doc)
+            Return doc
         End Function
     End Class
 End Namespace
@@ -44,6 +49,7 @@ Namespace Autodesk.Revit.DB
         Friend ReadOnly Property Elements As New List(Of Element)
         Public ReadOnly Property FamilyManager As FamilyManager
         Friend Property OpenTransaction As Transaction
+        Friend Property OpenedBy As ApplicationServices.Application
 
         ''' <summary>A new, empty project document.</summary>
         Public Sub New()
@@ -80,7 +86,10 @@ Namespace Autodesk.Revit.DB
             Call New XDocument(header, ToXml()).Save(fileName)
         End Sub
 
-        Public Function Close() As Boolean
+        ''' <summary>Not while a transaction is open; the stand-in saves nothing here.</summary>
+        Public Function Close(Optional saveModified As Boolean = True) As Boolean
+            If OpenTransaction IsNot Nothing Then Throw New InvalidOperationException("The document can't be closed while a transaction is open.")
+            If OpenedBy IsNot Nothing Then OpenedBy.Documents.Remove(Me)
             Return True
         End Function
 
@@ -100,9 +109,17 @@ Namespace Autodesk.Revit.DB
         End Sub
     End Class
 
+    Public Enum TransactionStatus
+        Uninitialized
+        Started
+        RolledBack
+        Committed
+    End Enum
+
     Public Class Transaction
         Private ReadOnly doc As Document
         Private snapshot As XElement
+        Private status As TransactionStatus
 
         Public Sub New(document As Document, name As String)
             doc = document
@@ -112,16 +129,23 @@ Namespace Autodesk.Revit.DB
             If doc.OpenTransaction IsNot Nothing Then Throw New InvalidOperationException("A transaction is open already.")
             snapshot = doc.ToXml()
             doc.OpenTransaction = Me
+            status = TransactionStatus.Started
         End Sub
 
         Public Sub Commit()
             doc.OpenTransaction = Nothing
+            status = TransactionStatus.Committed
         End Sub
 
         Public Sub RollBack()
             doc.Load(snapshot)
             doc.OpenTransaction = Nothing
+            status = TransactionStatus.RolledBack
         End Sub
+
+        Public Function GetStatus() As TransactionStatus
+            Return status
+        End Function
     End Class
 
     Public Class FilteredElementCollector
@@ -228,19 +252,32 @@ Namespace Autodesk.Revit.DB
             Return ft
         End Function
 
+        ''' <summary>Takes a formula that is one constant: a number with a decimal point, or for a text
+        ''' parameter a text in double quotes.</summary>
         Public Sub SetFormula(familyParameter As FamilyParameter, formula As String)
             doc.CheckModifiable()
+            If ValueOfFormula(familyParameter, formula) Is Nothing Then Throw New ArgumentException("Invalid formula: " & formula)
             familyParameter.Formula = formula
         End Sub
+
+        Private Shared Function ValueOfFormula(familyParameter As FamilyParameter, formula As String) As String
+            If familyParameter.StorageType = StorageType.String Then
+                If formula.Length < 2 OrElse Not formula.StartsWith("""") OrElse Not formula.EndsWith("""") Then Return Nothing
+                Dim text As String = formula.Substring(1, formula.Length - 2)
+                Return If(text.Contains(""""), Nothing, text)
+            End If
+            Dim number As Double
+            Return If(Double.TryParse(formula, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, number), formula, Nothing)
+        End Function
 
         Public Sub [Set](familyParameter As FamilyParameter, value As Integer)
             doc.CheckModifiable()
             CurrentType.Values(familyParameter.Definition.Name) = value.ToString()
         End Sub
 
-        ''' <summary>A parameter's value in the current type: its formula, if it has one.</summary>
+        ''' <summary>A parameter's value in the current type: its formula's value, if it has one.</summary>
         Public Function ValueOf(familyParameter As FamilyParameter) As String
-            If familyParameter.Formula IsNot Nothing Then Return familyParameter.Formula
+            If familyParameter.Formula IsNot Nothing Then Return ValueOfFormula(familyParameter, familyParameter.Formula)
             Dim value As String = Nothing
             If CurrentType IsNot Nothing Then CurrentType.Values.TryGetValue(familyParameter.Definition.Name, value)
             Return value

@@ -4,9 +4,9 @@
 Namespace Autodesk.Revit.UI
 
     Public Enum Result
-        Succeeded
-        Failed
-        Cancelled
+        Failed = -1
+        Succeeded = 0
+        Cancelled = 1
     End Enum
 
     Public Interface IExternalApplication

@@ -4,7 +4,8 @@ Imports CyviZa
 
 Public Class ElnolorImporterTests
     Private ReadOnly project As New Document
-    Private ReadOnly importer As New ElnolorImporter(New Application, project)
+    Private ReadOnly app As New Application
+    Private ReadOnly importer As New ElnolorImporter(app, project)
     Private ReadOnly testFolder As String = Path.Combine(Path.GetDirectoryName(GetType(ElnolorImporter).Assembly.Location), "TestLOD")
     Private log As String = ""
 
@@ -26,7 +27,13 @@ Public Class ElnolorImporterTests
 
     <Fact>
     Public Sub ImportsTheTypeAsAFamilyWithTheCatalogValues()
-        Import("KST16-H160", "1200101", "ElnolorSS", params:={Tuple.Create("Elnolor® type KST_height", 160.0)}.ToList())
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("nl-NL")
+        Try
+            Import("KST16-H160", "1200101", "ElnolorSS", params:={Tuple.Create("Elnolor® type KST_height", 160.5)}.ToList())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         Dim family As Family = Families().Single()
         Assert.Equal("Elnolor KST16-H160", family.Name)
@@ -35,7 +42,7 @@ Public Class ElnolorImporterTests
         Assert.Equal("KST type 16", v("Elnolor description"))
         Assert.Equal("4", v("Elnolor bar count"))
         Assert.Equal("0", v("Elnolor fire protection"))
-        Assert.Equal("160", v("Elnolor® type KST_height"))
+        Assert.Equal("160.5", v("Elnolor® type KST_height"))
         Assert.Contains(family.Contents.Types, Function(t) t.Name = "KST16-H160")
         Assert.EndsWith("Imported." & vbNewLine, log)
         Assert.False(File.Exists(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "TemporaryIsokorb.rfa")))
@@ -75,7 +82,7 @@ Public Class ElnolorImporterTests
             "<Parameter Name='Width' StorageType='Double' ParameterType='Length'/><Parameter Name='Depth' StorageType='Double' ParameterType='Length'/>" &
             "<Parameter Name='Count' StorageType='Integer' ParameterType='Integer'/><Parameter Name='Bars' StorageType='Integer' ParameterType='Integer'/>" &
             "<Parameter Name='Fire' StorageType='Integer' ParameterType='YesNo'/><Parameter Name='Coated' StorageType='Integer' ParameterType='YesNo'/>" &
-            "<Type Name='Default'><Value Parameter='Width'>10</Value><Value Parameter='Count'>3</Value><Value Parameter='Fire'>0</Value><Value Parameter='Coated'>1</Value></Type></Family>")
+            "<Type Name='Other'/><Type Name='R1'><Value Parameter='Width'>10</Value><Value Parameter='Count'>3</Value><Value Parameter='Fire'>0</Value><Value Parameter='Coated'>1</Value></Type></Family>")
         Dim names As String() = {"ClientType", "Width", "Depth", "Count", "Bars", "Fire", "Coated", "Colour"}
         Dim catalogValues As String() = {"K", "no", "2,5x", "not", "many", "Yes", "no", "red"}
         File.WriteAllText(Path.Combine(testFolder, "Rules.xml"),
@@ -95,6 +102,30 @@ Public Class ElnolorImporterTests
         Assert.Contains("Parse Integer error Parameter Bars - value many", log)
         Assert.Contains("Missing parameter -Colour", log)
         Assert.DoesNotContain("ClientType", log)
+    End Sub
+
+    <Fact>
+    Public Sub FamilyEditThatFailsIsRolledBackAndClosed()
+        File.Copy(Path.Combine(testFolder, "..", "DataLOD450", "ElnolorSS.rfa"), Path.Combine(testFolder, "Quote.rfa"), True)
+        File.WriteAllText(Path.Combine(testFolder, "Quote.xml"), "<Catalog><Parameters><Param ID='1' Name='Elnolor description'/></Parameters><Elnolors><IK MatNr='8'><ParamValue ID='1'>Bar 3/4&quot;</ParamValue></IK></Elnolors></Catalog>")
+        Assert.Throws(Of ArgumentException)(Sub() Import("Q1", "8", "Quote", "TestLOD"))
+        Assert.Empty(app.Documents)
+        Assert.Empty(Families())
+    End Sub
+
+    <Fact>
+    Public Sub FamilyThatCannotBeLoadedIsLoggedAsAnError()
+        Dim blocking As String = Path.Combine(testFolder, "TemporaryIsokorb.rfa")
+        File.Copy(Path.Combine(testFolder, "..", "DataLOD450", "ElnolorBB.rfa"), blocking, True)
+        Dim tr As New Transaction(project, "Load")
+        tr.Start()
+        project.LoadFamily(blocking, Nothing)
+        tr.Commit()
+
+        Import("K20-CV35-H180", "1000101", "ElnolorBB")
+        Assert.Contains("Error - ", log)
+        Assert.DoesNotContain("Imported.", log)
+        Assert.Single(Families())
     End Sub
 
 End Class

@@ -67,6 +67,31 @@ Public Class SelectorTests
     End Sub
 
     <Fact>
+    Public Sub SharedStrengthIsListedOnceAndFractionalHeightsCanBeSelected()
+        Dim ss As LOD450SelectorSS = Panel(New LOD450SelectorSS)
+        Dim twin As ElnolorDataSet.CALVANORElnolorSSRow = ss.dsElnolor.CALVANORElnolorSS.First(Function(r) r.MatNr = "1200301")
+        ss.dsElnolor.CALVANORElnolorSS.Rows.Add(twin.ItemArray.Select(Function(x) If(x.Equals("1200301"), "1200302", x)).ToArray())
+        ss.SelectMainType("ZST")
+        Assert.Equal({"12"}, Entries(ss.lsbStrong))
+        Assert.Equal(0, ss.lsbStrong.SelectedIndex)
+
+        Dim id As LOD450SelectorID = Panel(New LOD450SelectorID)
+        Dim row As ElnolorDataSet.SIASIDockRow = id.dsElnolor.SIASIDock.NewSIASIDockRow()
+        row.ItemArray = id.dsElnolor.SIASIDock.First(Function(r) r.MatNr = "1300101").ItemArray
+        row.MatNr = "1300105"
+        row.Height = 212.5
+        id.dsElnolor.SIASIDock.AddSIASIDockRow(row)
+        id.SelectMainType("IDock 1")
+        Pick(id.lsbLenght, "500")
+        Pick(id.lsbHeight, "212.5 mm")
+        Assert.True(id.btnSelect.Enabled)
+        id.SelectElnolor("1300105")
+        Pick(id.lsbHeight, "212.5 mm")
+        id.btnSelect.PerformClick()
+        Assert.Equal("1300105", selected.MatNumber)
+    End Sub
+
+    <Fact>
     Public Sub SelectElnolorShowsJustThatRowOrNothingChanges()
         Dim ss As LOD450SelectorSS = Panel(New LOD450SelectorSS)
         ss.SelectMainType("KST")
