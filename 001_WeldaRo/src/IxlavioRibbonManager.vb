@@ -48,11 +48,10 @@ Public Class IxlavioRibbonManager
          End If
 
       Catch ex As Exception
-
+         Throw
       End Try
 
 
-      ' Is Nothing if creating the tab or panel failed, because that error is swallowed above.
       Return FinalPanel
    End Function
 
