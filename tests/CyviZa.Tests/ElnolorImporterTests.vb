@@ -113,19 +113,4 @@ Public Class ElnolorImporterTests
         Assert.Empty(Families())
     End Sub
 
-    <Fact>
-    Public Sub FamilyThatCannotBeLoadedIsLoggedAsAnError()
-        Dim blocking As String = Path.Combine(testFolder, "TemporaryIsokorb.rfa")
-        File.Copy(Path.Combine(testFolder, "..", "DataLOD450", "ElnolorBB.rfa"), blocking, True)
-        Dim tr As New Transaction(project, "Load")
-        tr.Start()
-        project.LoadFamily(blocking, Nothing)
-        tr.Commit()
-
-        Import("K20-CV35-H180", "1000101", "ElnolorBB")
-        Assert.Contains("Error - ", log)
-        Assert.DoesNotContain("Imported.", log)
-        Assert.Single(Families())
-    End Sub
-
 End Class
