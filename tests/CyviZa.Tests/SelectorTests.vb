@@ -69,8 +69,10 @@ Public Class SelectorTests
     <Fact>
     Public Sub SharedStrengthIsListedOnceAndFractionalHeightsCanBeSelected()
         Dim ss As LOD450SelectorSS = Panel(New LOD450SelectorSS)
-        Dim twin As ElnolorDataSet.CALVANORElnolorSSRow = ss.dsElnolor.CALVANORElnolorSS.First(Function(r) r.MatNr = "1200301")
-        ss.dsElnolor.CALVANORElnolorSS.Rows.Add(twin.ItemArray.Select(Function(x) If(x.Equals("1200301"), "1200302", x)).ToArray())
+        Dim twin As ElnolorDataSet.CALVANORElnolorSSRow = ss.dsElnolor.CALVANORElnolorSS.NewCALVANORElnolorSSRow()
+        twin.ItemArray = ss.dsElnolor.CALVANORElnolorSS.First(Function(r) r.MatNr = "1200301").ItemArray
+        twin.MatNr = "1200302"
+        ss.dsElnolor.CALVANORElnolorSS.AddCALVANORElnolorSSRow(twin)
         ss.SelectMainType("ZST")
         Assert.Equal({"12"}, Entries(ss.lsbStrong))
         Assert.Equal(0, ss.lsbStrong.SelectedIndex)
