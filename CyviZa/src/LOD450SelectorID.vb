@@ -139,7 +139,7 @@ Public Class LOD450SelectorID
         If Not Selected Is Nothing Then
             btnSelect.Enabled = True
             ' Such a row is still kept as the selection, but it cannot be reported.
-            If Selected.Err = 1 Or Selected.Err = 2 Then
+            If Selected.Err = Globals.UserDataErrorEnum.err_MissingRFA Or Selected.Err = Globals.UserDataErrorEnum.err_MatNr Then
                 lblError.Text = "Type data not available yet..."
                 btnSelect.Enabled = False
             Else

@@ -98,7 +98,7 @@ Public Class LOD450SelectorLists
 
     ''' <summary>Shows whether the chosen row can be selected: one with Err 1 or 2 cannot.</summary>
     Public Sub ShowSelection(lblError As Label, btnSelect As Button)
-        If Selected IsNot Nothing AndAlso (Selected("Err") = 1 Or Selected("Err") = 2) Then
+        If Selected IsNot Nothing AndAlso (Selected("Err") = Globals.UserDataErrorEnum.err_MissingRFA Or Selected("Err") = Globals.UserDataErrorEnum.err_MatNr) Then
             lblError.Text = "Type data not available yet..."
             btnSelect.Enabled = False
         Else

@@ -103,7 +103,7 @@ Public Class LOD450SelectorSS
         If Selected IsNot Nothing Then
             btnSelect.Enabled = True
 
-            If Selected.Err = 1 Or Selected.Err = 2 Then
+            If Selected.Err = Globals.UserDataErrorEnum.err_MissingRFA Or Selected.Err = Globals.UserDataErrorEnum.err_MatNr Then
                 lblError.Text = "Type data not available yet..."
                 btnSelect.Enabled = False
             Else
