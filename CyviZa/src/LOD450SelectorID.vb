@@ -97,10 +97,10 @@ Public Class LOD450SelectorID
         lsbLenght.ValueMember = "Value"
         lsbLenght.DataSource = dsElnolor.Length
 
-        Dim moMaxHeight As ElnolorDataSet.HeightRow = dsElnolor.Height.NewHeightRow
-        moMaxHeight.Value = Selected.Height
-        moMaxHeight.DisplayValue = String.Format("{0} mm", Selected.Height)
-        dsElnolor.Height.AddHeightRow(moMaxHeight)
+        Dim moSingleHeight As ElnolorDataSet.HeightRow = dsElnolor.Height.NewHeightRow
+        moSingleHeight.Value = Selected.Height
+        moSingleHeight.DisplayValue = String.Format("{0} mm", Selected.Height)
+        dsElnolor.Height.AddHeightRow(moSingleHeight)
         lsbHeight.DisplayMember = "DisplayValue"
         lsbHeight.ValueMember = "Value"
         lsbHeight.DataSource = dsElnolor.Height
