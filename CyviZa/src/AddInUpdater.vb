@@ -165,11 +165,10 @@ Public Class AddInUpdater
     ''' <returns>Full resource file path.</returns>
     Private Function prvGetResourceFilePath(ByVal FileName As String) As String
 
-        Dim AssemblyName As IO.FileInfo = New IO.FileInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
-        Dim AssemblyPath As String = AssemblyName.DirectoryName
-        Dim FileUri As String = IO.Path.Combine(AssemblyPath, FileName)
+        Dim AssemblyFile As IO.FileInfo = New IO.FileInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
+        Dim AssemblyPath As String = AssemblyFile.DirectoryName
 
-        Return FileUri
+        Return IO.Path.Combine(AssemblyPath, FileName)
 
     End Function ' prvGetResourceFilePath
 

@@ -110,9 +110,7 @@ Public Class AddToolToRibbon
         Try
 
             If sName <> "" Then
-                Dim fn2 As String = GetFullPath(sName)
-
-                imageUri = New Uri(fn2)
+                imageUri = New Uri(GetFullPath(sName))
                 GetImageSource = New BitmapImage(imageUri)
 
             End If
@@ -123,8 +121,7 @@ Public Class AddToolToRibbon
 
     Private Shared Function GetFullPath(ByVal sFileName As String) As String
         'Look for image file in same path as this program
-        Dim pfop As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
-        GetFullPath = IO.Path.Combine(pfop, sFileName)
+        GetFullPath = IO.Path.Combine(IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location), sFileName)
     End Function ' GetFullPath
 
     ''' <summary>
@@ -134,8 +131,7 @@ Public Class AddToolToRibbon
     ''' <param name="bmp"></param>
     ''' <returns></returns>
     Private Function CreateImageSource(bmp As Drawing.Bitmap) As System.Windows.Media.ImageSource
-        Dim imageSource As System.Windows.Media.ImageSource = ToWpfBitmap(bmp)
-        Return imageSource
+        Return ToWpfBitmap(bmp)
     End Function
 
     ''' <summary>

@@ -203,33 +203,22 @@ Public Class ElnolorImporter
     End Function
 
     Private Function prvGetRFAPath(ByVal RFALibrary As String, ByVal LODFolder As String) As String
-        Dim rv As String
         Dim myAppData As String = Me.prvGetAppDataFolder()
 
         ' For example, RFALibrary "ABC" with "DataLOD300" gives <assembly
         ' folder>\DataLOD300\ABC.rfa.
-        rv = Path.Combine(myAppData, LODFolder, RFALibrary & ".rfa")
-
-        Return rv
+        Return Path.Combine(myAppData, LODFolder, RFALibrary & ".rfa")
     End Function
 
     Private Function prvGetXMLPath(ByVal RFALibrary As String, ByVal LODFolder As String) As String
-        Dim rv As String
-
         Dim myAppData As String = Me.prvGetAppDataFolder()
-        rv = Path.Combine(myAppData, LODFolder, RFALibrary & ".xml")
-
-        Return rv
+        Return Path.Combine(myAppData, LODFolder, RFALibrary & ".xml")
     End Function
 
     Private Function prvGetTempFilePath(ByVal TempFileName As String) As String
-        Dim rv As String
-
         ' This is the same roaming AppData folder that the cleanup in ImportElnolor scans.
         Dim myAppData As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-        rv = Path.Combine(myAppData, TempFileName & ".rfa")
-
-        Return rv
+        Return Path.Combine(myAppData, TempFileName & ".rfa")
     End Function
 
     Private Sub prvReadXMLParams()

@@ -350,8 +350,7 @@ Public Class LOD450Dialog
         Dim dlg As New ElnolorExamplesDialog
         ' Group order (BB, BS, SS, ID) must follow JointTypeEnum order, because the group index is
         ' cast to that enum.
-        Dim jointType As Globals.JointTypeEnum = CType(uexp.SelectedGroup.Index, Globals.JointTypeEnum)
-        dlg.JointType = jointType
+        dlg.JointType = CType(uexp.SelectedGroup.Index, Globals.JointTypeEnum)
         ' Examples dialog opens 100 px left of this dialog, non-modal and owned by it.
         dlg.SetDesktopLocation(Me.Location.X - 100, Me.Location.Y)
         dlg.Show(Me)
