@@ -98,7 +98,7 @@ Public Class LOD450Dialog
 
     End Sub
 
-    Protected Sub prvInitializeSelectiorControl(sMainType As String)
+    Protected Sub prvInitializeSelectorControl(sMainType As String)
         Dim oldSelector As LOD450Selector = moSelector
 
         Select Case sMainType
@@ -137,7 +137,7 @@ Public Class LOD450Dialog
     End Function
     Private Sub uexp_ActiveItemChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles uexp.ActiveItemChanged
 
-        ' These main type strings must match the cases in prvInitializeSelectiorControl and the
+        ' These main type strings must match the cases in prvInitializeSelectorControl and the
         ' MainType values in the data.
         Select Case e.Item.Key
             Case "typeK"
@@ -166,7 +166,7 @@ Public Class LOD450Dialog
                 msMainType = ""
         End Select
 
-        prvInitializeSelectiorControl(msMainType)
+        prvInitializeSelectorControl(msMainType)
         If Me.moSelector IsNot Nothing Then Me.moSelector.SelectMainType(msMainType)
 
     End Sub
@@ -174,7 +174,7 @@ Public Class LOD450Dialog
     Private Sub uexp_GroupClick(sender As Object, e As Infragistics.Win.UltraWinExplorerBar.GroupEventArgs) Handles uexp.GroupClick
         ' A group header click clears the type, which hides the selector and shows lblStart again.
         msMainType = ""
-        prvInitializeSelectiorControl(msMainType)
+        prvInitializeSelectorControl(msMainType)
     End Sub
 
     Private Sub uexp_SelectedGroupChanged(sender As Object, e As Infragistics.Win.UltraWinExplorerBar.GroupEventArgs) Handles uexp.SelectedGroupChanged
@@ -329,9 +329,9 @@ Public Class LOD450Dialog
             End If
             'Mark current elnolor type
             msMainType = sMainType
-            ' prvInitializeSelectiorControl is called directly here; when the selector is
+            ' prvInitializeSelectorControl is called directly here; when the selector is
             ' unchanged it does nothing.
-            Me.prvInitializeSelectiorControl(msMainType)
+            Me.prvInitializeSelectorControl(msMainType)
 
             If moSelector IsNot Nothing Then
                 moSelector.SelectElnolor(sMatNr)
@@ -339,7 +339,7 @@ Public Class LOD450Dialog
         Else
             MessageBox.Show(String.Format("Non-existing Material number {0}", sMatNr), "Ixlavio Elnolor", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' For an unknown number the current type is re-applied, so the view stays as it was.
-            prvInitializeSelectiorControl(msMainType)
+            prvInitializeSelectorControl(msMainType)
         End If
         ' Clearing the box disables btnMatNr through TextChanged.
         txtMatNumber.Text = ""
@@ -399,11 +399,11 @@ Public Class LOD450Dialog
     ''' Files are resolved next to the executing assembly, images in its ImgLOD450 subfolder; other
     ''' resource types give "".
     ''' </summary>
-    Private Function prvGetResourceFilePath(FileName As String, ResssourceType As Globals.FileRessourceTypeEnum) As String
+    Private Function prvGetResourceFilePath(FileName As String, ResourceType As Globals.FileRessourceTypeEnum) As String
         Dim asm As New IO.FileInfo(Reflection.Assembly.GetExecutingAssembly.Location)
         Dim strLocation = asm.DirectoryName
         Dim FilePath As String = ""
-        Select Case ResssourceType
+        Select Case ResourceType
             Case Globals.FileRessourceTypeEnum.ElnolorImage
                 FilePath = IO.Path.Combine(strLocation, "ImgLOD450", FileName)
             Case Globals.FileRessourceTypeEnum.UserDataXML

@@ -16,7 +16,7 @@ Public Class LOD450SelectorSS
 
         Me.lblError.Text = ""
 
-        prvFillStromgnessTable()
+        prvFillStrengthTable()
 
 
 
@@ -134,7 +134,7 @@ Public Class LOD450SelectorSS
         ResetBoldLabel(lblHeight)
 
     End Sub
-    Private Sub prvFillStromgnessTable()
+    Private Sub prvFillStrengthTable()
 
         Dim newrow As ElnolorDataSet.StongnessRow
 
@@ -343,7 +343,7 @@ Public Class LOD450SelectorSS
             ' After the event the controls are reset and the strength list is refilled for the
             ' same main type, ready for the next pick.
             prvReSetControls()
-            prvFillStromgnessTable()
+            prvFillStrengthTable()
 
         End If
 
